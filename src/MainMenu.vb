@@ -52,7 +52,7 @@ Public Class MainMenu
         mesh.Show()
     End Sub
 
-    Private Sub BtnFMail_Click(sender As Object, e As EventArgs) Handles BtnFMail.Click
+    Private Sub BtnFMail_Click(sender As Object, e As EventArgs) Handles BtnFMail.Click, FMailToolStripMenuItem.Click
         ' Fixed install path. If the file is missing or won't start, the catch shows the reason
         ' and the menu stays open.
         Dim fmailPath As String = "C:\Program Files (x86)\RalraNix\FMail\FMail.exe"

@@ -79,7 +79,8 @@ Public Class OOPriceChecker
                     Throw New UriFormatException($"Invalid URL format: {url}")
                 End If
 
-                ' Set the prices in the respective text boxes
+                ' Set the link and the prices in the respective text boxes
+                TxtLink.Text = url
                 TextBoxCurrentPrice.Text = price
                 ' The new price starts equal to the current price, so pressing Next without
                 ' editing logs nothing.

@@ -6,6 +6,10 @@ Public Class veltevio
         WebView_Admin.Reload()
     End Sub
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        WebView_Website.Reload()
+    End Sub
+
     Private Async Sub veltevio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Wait for the admin engine to start before setting its address.

@@ -1,0 +1,3 @@
+Public Class finances
+
+End Class
