@@ -5,7 +5,7 @@
 Friend Module Modal
     ''' <summary>
     ''' Runs open; once a modal window shows, runs inside on it, closes it and returns its message
-    ''' (a message box's text, else its title). Nothing when no modal window showed.
+    ''' box's text. Nothing when no message box showed.
     ''' </summary>
     Function Answer(open As Action, Optional inside As Action(Of Form) = Nothing) As String
         Dim text As String = Nothing, failure As Exception = Nothing
@@ -19,8 +19,7 @@ Friend Module Modal
                                    Catch ex As Exception
                                        failure = ex
                                    End Try
-                                   Dim message = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   text = If(message Is Nothing, dialog.Text, CStr(message.GetValue(dialog)))
+                                   text = CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(dialog))
                                    dialog.Close()
                                End Sub
         timer.Start()
