@@ -7,8 +7,12 @@ Public Class MainMenu
 
     Private Sub BtnVelteVio_Click(sender As Object, e As EventArgs) Handles BtnVelteVio.Click
         ' ShowDialog blocks this menu until VelteVio closes; the View menu item opens it without
-        ' blocking.
-        veltevio.ShowDialog()
+        ' blocking. Once it is open that way, the button brings it to the front instead.
+        If veltevio.Visible Then
+            veltevio.Activate()
+        Else
+            veltevio.ShowDialog()
+        End If
     End Sub
 
     Private Sub BtnLogOut_Click(sender As Object, e As EventArgs) Handles BtnLogOut.Click
@@ -64,7 +68,11 @@ Public Class MainMenu
     End Sub
 
     Private Sub BtnOutdoors_Click(sender As Object, e As EventArgs) Handles BtnOutdoors.Click
-        outdoors.ShowDialog()
+        If outdoors.Visible Then
+            outdoors.Activate()
+        Else
+            outdoors.ShowDialog()
+        End If
     End Sub
 
     Private Sub OutdoorsmansOutletToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OutdoorsmansOutletToolStripMenuItem.Click

@@ -10,7 +10,11 @@ Public Class OOPriceChecker
     ''' <summary>
     ''' Each row is the raw Split result, so editing row(1) changes what SaveProducts writes back.
     ''' </summary>
-    Dim products As List(Of String())
+    Dim products As New List(Of String())
+    ''' <summary>
+    ''' The header row, if the file has one. SaveProducts writes it back first.
+    ''' </summary>
+    Dim header As String()
     ''' <summary>
     ''' Both paths are relative, so they resolve against the working directory.
     ''' </summary>
@@ -30,8 +34,7 @@ Public Class OOPriceChecker
 
             ' Check if the first line is a header and remove it if necessary
             If products.Count > 0 AndAlso products(0)(0).ToLower() = "link" Then
-                ' The header row is not kept in memory, so SaveProducts writes the file without
-                ' it.
+                header = products(0)
                 products.RemoveAt(0)
             End If
 
@@ -69,22 +72,21 @@ Public Class OOPriceChecker
             ' Debugging: Print the URL being attempted to load
             Console.WriteLine($"Attempting to load URL: {url}")
 
+            ' Set the link and the prices in the respective text boxes
+            TxtLink.Text = url
+            TextBoxCurrentPrice.Text = price
+            ' The new price starts equal to the current price, so pressing Next without
+            ' editing logs nothing.
+            TextBoxNewPrice.Text = price
+
             Try
                 ' Validate URL format
                 If Uri.IsWellFormedUriString(url, UriKind.Absolute) Then
                     WebView21.Source = New Uri(url) ' Load the URL into WebView21
                 Else
-                    ' Prices are set only after this check passes. On an invalid URL the boxes
-                    ' keep the previous values.
+                    ' The boxes already hold this row, so Next without editing keeps its price.
                     Throw New UriFormatException($"Invalid URL format: {url}")
                 End If
-
-                ' Set the link and the prices in the respective text boxes
-                TxtLink.Text = url
-                TextBoxCurrentPrice.Text = price
-                ' The new price starts equal to the current price, so pressing Next without
-                ' editing logs nothing.
-                TextBoxNewPrice.Text = price
             Catch ex As UriFormatException
                 MessageBox.Show($"Error loading URL: {ex.Message}", "Invalid URL", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Catch ex As Exception
@@ -99,8 +101,9 @@ Public Class OOPriceChecker
     Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
         If currentIndex < products.Count Then
             Dim url As String = products(currentIndex)(0)
-            ' The comparison is exact text, so "10" and "10.00" count as a change.
-            Dim originalPrice As String = products(currentIndex)(1)
+            ' The comparison is exact text apart from surrounding spaces, so "10" and "10.00" count
+            ' as a change.
+            Dim originalPrice As String = products(currentIndex)(1).Trim()
             Dim newPrice As String = TextBoxNewPrice.Text
 
             ' Check for price change
@@ -126,6 +129,7 @@ Public Class OOPriceChecker
     Private Sub SaveProducts()
         ' Write all products back to the products file
         Dim productLines As List(Of String) = products.Select(Function(product) String.Join(",", product)).ToList()
+        If header IsNot Nothing Then productLines.Insert(0, String.Join(",", header))
         ' Rewrites the whole file on every Next.
         File.WriteAllLines(productsFilePath, productLines)
     End Sub

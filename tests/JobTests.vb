@@ -99,6 +99,7 @@ Public Class JobTests
                      End Sub)
         Assert.Equal({1, 1}, {admin, website})
         menu.VelteVioToolStripMenuItem.PerformClick()
+        menu.BtnVelteVio.PerformClick()
         Assert.True(MyProject.Forms.veltevio.Visible)
     End Sub
 
@@ -125,11 +126,12 @@ Public Class JobTests
                      End Sub)
         Assert.Equal({1, 1, 0, 0}, counts)
         menu.OutdoorsmansOutletToolStripMenuItem.PerformClick()
+        menu.BtnOutdoors.PerformClick()
         Assert.True(MyProject.Forms.outdoors.Visible)
     End Sub
 
     <Fact>
-    Sub MeshFillsTheFormAfterEachNavigationAndReportsFailure()
+    Sub MeshFillsTheFormOnceAndReportsFailure()
         Dim menu = LogIn("grace")
         Dim output As New StringWriter()
         Dim standard = Console.Out
@@ -137,12 +139,14 @@ Public Class JobTests
         Try
             menu.MeshToolStripMenuItem.PerformClick()
             Application.DoEvents()
+            MyProject.Forms.mesh.WebView_Mesh.Reload()
+            Application.DoEvents()
         Finally
             Console.SetOut(standard)
         End Try
         Dim mesh = MyProject.Forms.mesh
         Assert.Equal("https://mesh.example/", mesh.WebView_Mesh.Source.ToString())
-        Assert.Contains("document.querySelector('form').submit();", output.ToString())
+        Assert.Single(output.ToString().Split({"document.querySelector('form').submit();"}, StringSplitOptions.None).Skip(1))
         Dim failed As New Microsoft.Web.WebView2.Core.CoreWebView2NavigationCompletedEventArgs With {.IsSuccess = False}
         Dim handler = GetType(SelnoLor.mesh).GetMethod("WebView_Mesh_NavigationCompleted", BindingFlags.NonPublic Or BindingFlags.Instance)
         Assert.Equal("Page failed to load.", Modal.Answer(Sub() handler.Invoke(mesh, {mesh.WebView_Mesh, failed})))
@@ -169,7 +173,7 @@ Public Class JobTests
         checker.ButtonNext.PerformClick()
         Assert.Equal({"https://shop.example/axe", "35"}, {checker.TxtLink.Text, checker.TextBoxCurrentPrice.Text})
         Assert.Equal({"https://shop.example/tent,120,99"}, File.ReadAllLines("pricechanged.csv"))
-        Assert.Equal({"https://shop.example/tent,99,Tent", "https://shop.example/axe,35"}, File.ReadAllLines("products.csv"))
+        Assert.Equal({"link,price", "https://shop.example/tent,99,Tent", "https://shop.example/axe,35"}, File.ReadAllLines("products.csv"))
         Assert.Equal("End of list reached.", Modal.Answer(Sub() checker.ButtonNext.PerformClick()))
         Assert.Single(File.ReadAllLines("pricechanged.csv"))
     End Sub
@@ -177,11 +181,13 @@ Public Class JobTests
     <Theory>
     <InlineData(Nothing, "Error loading products: ")>
     <InlineData("link,price", "No valid products found in the CSV file.")>
-    <InlineData("not a link,10", "Error loading URL: Invalid URL format: not a link")>
-    Sub PriceCheckerSaysWhatIsWrongWithProducts(products As String, message As String)
+    <InlineData("not a link, 10 ", "Error loading URL: Invalid URL format: not a link")>
+    Sub PriceCheckerSaysWhatIsWrongWithProductsAndNextChangesNothing(products As String, message As String)
         If products IsNot Nothing Then File.WriteAllText("products.csv", products)
         Dim menu = LogIn("judy")
         Assert.StartsWith(message, Modal.Answer(Sub() menu.BtnPriceChecker.PerformClick()))
+        Modal.Answer(Sub() MyProject.Forms.OOPriceChecker.ButtonNext.PerformClick())
+        Assert.False(File.Exists("pricechanged.csv"))
     End Sub
 
     <Fact>

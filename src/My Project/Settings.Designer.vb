@@ -61,6 +61,30 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("example_user")>
+        Public Property MeshUsername() As String
+            Get
+                Return CType(Me("MeshUsername"), String)
+            End Get
+            Set
+                Me("MeshUsername") = Value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("YOUR_PASSWORD")>
+        Public Property MeshPassword() As String
+            Get
+                Return CType(Me("MeshPassword"), String)
+            End Get
+            Set
+                Me("MeshPassword") = Value
+            End Set
+        End Property
+
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("1.0.0")>
