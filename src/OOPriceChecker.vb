@@ -22,7 +22,7 @@ Public Class OOPriceChecker
     Dim priceChangedFilePath As String = "pricechanged.csv"
 
     ' Load event to initialize the form and load data
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub OOPriceChecker_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Split ignores CSV quoting. Fields after the price are kept and rejoined unchanged on
         ' save.
         Try
