@@ -27,7 +27,7 @@ Public Class OOPriceChecker
         ' save.
         Try
             ' Load products from CSV file and filter valid lines
-            products = File.ReadAllLines("products.csv") _
+            products = File.ReadAllLines(productsFilePath) _
                         .Where(Function(line) Not String.IsNullOrWhiteSpace(line) AndAlso line.Contains(",")) _
                         .Select(Function(line) line.Split(","c)) _
                         .ToList()
