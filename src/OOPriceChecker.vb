@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms.DataFormats
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 ''' <summary>
 ''' Works through products.csv one row at a time and writes every Next straight back to disk.
 ''' </summary>
